@@ -77,17 +77,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ClickOnACardReadsItsLoveText()
+    Public Sub ClickOnACardReadsItForTheChosenTopic()
         Using form = ShownForm()
             form.RadioButton1.Checked = True
             ClickOn(form.PictureBox17)
             Assert.StartsWith("倒吊者(正位)::感情上", form.Label1.Text)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ClickOnACardReadsItsStudyTextWhenStudyIsChosen()
-        Using form = ShownForm()
             form.RadioButton2.Checked = True
             ClickOn(form.PictureBox17)
             Assert.StartsWith("倒吊者(正位)::你的學業", form.Label1.Text)
